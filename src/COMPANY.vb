@@ -136,7 +136,7 @@ Public Class COMPANY
     ''' Not marked IsDbGenerated, so an insert sends whatever value this property holds. Nothing in
     ''' the class assigns it, so set it before saving a new company.
     ''' </summary>
-    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_COMPANYID", DbType:="UniqueIdentifier NOT NULL")>  _
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_COMPANYID", DbType:="UniqueIdentifier NOT NULL", IsPrimaryKey:=true)>  _
     Public Property COMPANYID() As System.Guid
         Get
             Return Me._COMPANYID
