@@ -79,41 +79,44 @@ Public Class Form1
         DataGridView1.DataSource = attachments
       Case "rbLookup"
         framework.LogOn(PADFile, ACTUserName, ACTUserPassword)
-        Dim criteriaColumn = framework.Lookups.GetCriteriaColumn("TBL_CONTACT", "BUSINESS_STATE", True)
-        Dim criteria(0) As Criteria
-        Dim operationEnum = OperatorEnum.IsExactly
-        Dim sValue = "CA"
-        ' There is only one criterion, so nothing precedes it and no logical operator joins it.
-        criteria(0) = New Criteria(LogicalOperator.None, CByte(0), CByte(0), criteriaColumn, operationEnum, sValue)
-        Dim contactLookup = framework.Lookups.LookupContactsReplace(criteria, True, True)
-        ' No sort is applied here, because sorting happens after the city narrowing.
-        Dim baseLookup = contactLookup.GetContacts(Nothing)
-        criteriaColumn = framework.Lookups.GetCriteriaColumn("TBL_CONTACT", "BUSINESS_CITY", True)
-        ' The result holds contacts whose state is exactly "CA" and whose city is exactly "Los
-        ' Angeles".
-        Dim aContactSource = framework.Lookups.LookupContactsNarrow(baseLookup, "Los Angeles", OperatorEnum.IsExactly, criteriaColumn)
-        Dim lastNameField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.LASTNAME", True)
-        Dim firstNameField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.FIRSTNAME", True)
-        Dim userField10 = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.USER10", True)
-        Dim unsortedContacts = aContactSource.GetContacts(New Act.Shared.Collections.SortCriteria() {New Act.Shared.Collections.SortCriteria(lastNameField, System.ComponentModel.ListSortDirection.Ascending),
-                                                                                                        New Act.Shared.Collections.SortCriteria(firstNameField, System.ComponentModel.ListSortDirection.Ascending)})
-        Dim dataSource As List(Of ContactIdentity) = New List(Of ContactIdentity)
-        Dim item2 As ContactIdentity
-        ' Rows keep the order from the sort criteria: last name first, then first name.
-        For index = 0 To unsortedContacts.Count - 1
-          item2 = New ContactIdentity With {.CompanyName = unsortedContacts(index).Company, .LastName = unsortedContacts(index).LastName, .FirstName = unsortedContacts(index).FirstName, .City = CType(unsortedContacts(index).Fields("CITY", Act.Framework.MutableEntities.FieldNameType.Logical), String), .State = CType(unsortedContacts(index).Fields("STATE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .Phone = CType(unsortedContacts(index).Fields("PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .MobilePhone = CType(unsortedContacts(index).Fields("MOBILE_PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String)}
-          dataSource.Add(item2)
-          ' Both tests must hold, so a second run finds USER10 already filled and writes nothing.
-          ' Contacts managed by another user are shown but left unchanged. Update is called only
-          ' after a value has been set.
-          If unsortedContacts(index).Fields("USER10", Act.Framework.MutableEntities.FieldNameType.Logical) = String.Empty AndAlso unsortedContacts(index).IsRequestingUserRecordManager Then
-            ' Now.ToString formats the time in the current culture.
-            userField10.SetValue(unsortedContacts(index), Now.ToString)
-            unsortedContacts(index).Update()
-          End If
-        Next
-        DataGridView1.DataSource = dataSource
-        framework.LogOff()
+        Try
+          Dim criteriaColumn = framework.Lookups.GetCriteriaColumn("TBL_CONTACT", "BUSINESS_STATE", True)
+          Dim criteria(0) As Criteria
+          Dim operationEnum = OperatorEnum.IsExactly
+          Dim sValue = "CA"
+          ' There is only one criterion, so nothing precedes it and no logical operator joins it.
+          criteria(0) = New Criteria(LogicalOperator.None, CByte(0), CByte(0), criteriaColumn, operationEnum, sValue)
+          Dim contactLookup = framework.Lookups.LookupContactsReplace(criteria, True, True)
+          ' No sort is applied here, because sorting happens after the city narrowing.
+          Dim baseLookup = contactLookup.GetContacts(Nothing)
+          criteriaColumn = framework.Lookups.GetCriteriaColumn("TBL_CONTACT", "BUSINESS_CITY", True)
+          ' The result holds contacts whose state is exactly "CA" and whose city is exactly "Los
+          ' Angeles".
+          Dim aContactSource = framework.Lookups.LookupContactsNarrow(baseLookup, "Los Angeles", OperatorEnum.IsExactly, criteriaColumn)
+          Dim lastNameField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.LASTNAME", True)
+          Dim firstNameField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.FIRSTNAME", True)
+          Dim userField10 = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.USER10", True)
+          Dim unsortedContacts = aContactSource.GetContacts(New Act.Shared.Collections.SortCriteria() {New Act.Shared.Collections.SortCriteria(lastNameField, System.ComponentModel.ListSortDirection.Ascending),
+                                                                                                          New Act.Shared.Collections.SortCriteria(firstNameField, System.ComponentModel.ListSortDirection.Ascending)})
+          Dim dataSource As List(Of ContactIdentity) = New List(Of ContactIdentity)
+          Dim item2 As ContactIdentity
+          ' Rows keep the order from the sort criteria: last name first, then first name.
+          For index = 0 To unsortedContacts.Count - 1
+            item2 = New ContactIdentity With {.CompanyName = unsortedContacts(index).Company, .LastName = unsortedContacts(index).LastName, .FirstName = unsortedContacts(index).FirstName, .City = CType(unsortedContacts(index).Fields("CITY", Act.Framework.MutableEntities.FieldNameType.Logical), String), .State = CType(unsortedContacts(index).Fields("STATE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .Phone = CType(unsortedContacts(index).Fields("PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .MobilePhone = CType(unsortedContacts(index).Fields("MOBILE_PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String)}
+            dataSource.Add(item2)
+            ' Both tests must hold, so a second run finds USER10 already filled and writes nothing.
+            ' Contacts managed by another user are shown but left unchanged. Update is called only
+            ' after a value has been set.
+            If unsortedContacts(index).Fields("USER10", Act.Framework.MutableEntities.FieldNameType.Logical) = String.Empty AndAlso unsortedContacts(index).IsRequestingUserRecordManager Then
+              ' Now.ToString formats the time in the current culture.
+              userField10.SetValue(unsortedContacts(index), Now.ToString)
+              unsortedContacts(index).Update()
+            End If
+          Next
+          DataGridView1.DataSource = dataSource
+        Finally
+          framework.LogOff()
+        End Try
       Case "rbPickList"
         framework.LogOn(PADFile, ACTUserName, ACTUserPassword)
         Dim picklistField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.BUSINESS_CITY", True)
