@@ -10,7 +10,7 @@ Imports System.Data.Linq.Mapping
 Public Class OPPORTUNITY
     
     Dim _OPPORTUNITYID As Guid
-    <Column(Storage := "_OPPORTUNITYID", DbType := "UniqueIdentifier NOT NULL")>  _
+    <Column(Storage := "_OPPORTUNITYID", DbType := "UniqueIdentifier NOT NULL", IsPrimaryKey := True)>  _
     Public Property OPPORTUNITYID() As Guid
         Get
             Return _OPPORTUNITYID
