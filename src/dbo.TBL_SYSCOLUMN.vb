@@ -1028,7 +1028,7 @@ Public Class TBL_SYSCOLUMN
     ''' REF_REALCOLUMNID. The inverse, holding the columns that point at this one, is
     ''' SYSCOLUMN_REF_REALCOLUMNID_FK1.
     ''' </summary>
-    <Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_SYSCOLUMN_REF_REALCOLUMNID_FK", ThisKey:="REF_REALCOLUMNID", OtherKey:="COLUMNID", IsForeignKey:=true)>  _
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="SYSCOLUMN_REF_REALCOLUMNID_FK", Storage:="_SYSCOLUMN_REF_REALCOLUMNID_FK", ThisKey:="REF_REALCOLUMNID", OtherKey:="COLUMNID", IsForeignKey:=true)>  _
     Public Property SYSCOLUMN_REF_REALCOLUMNID_FK() As TBL_SYSCOLUMN
         Get
             Return Me._SYSCOLUMN_REF_REALCOLUMNID_FK.Entity
