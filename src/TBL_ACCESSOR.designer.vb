@@ -365,7 +365,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_ACCESSOR_DELEGATE_GRANTTOACCESSORID_FK", ThisKey:="ACCESSORID", OtherKey:="GRANTTOACCESSORID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="ACCESSOR_DELEGATE_GRANTTOACCESSORID_FK", Storage:="_ACCESSOR_DELEGATE_GRANTTOACCESSORID_FK", ThisKey:="ACCESSORID", OtherKey:="GRANTTOACCESSORID", DeleteRule:="NO ACTION")>  _
 	Public Property ACCESSOR_DELEGATE_GRANTTOACCESSORID_FK() As EntitySet(Of TBL_ACCESSOR_DELEGATE)
 		Get
 			Return Me._ACCESSOR_DELEGATE_GRANTTOACCESSORID_FK
@@ -403,7 +403,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_ACCESSOR_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="ACCESSOR_EDITUSERID_FK", Storage:="_ACCESSOR_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property ACCESSOR_EDITUSERID_FK() As EntitySet(Of TBL_ACCESSOR)
 		Get
 			Return Me._ACCESSOR_EDITUSERID_FK
@@ -443,7 +443,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_ACTIVITY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="ACTIVITY_EDITUSERID_FK", Storage:="_ACTIVITY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property ACTIVITY_EDITUSERID_FK() As EntitySet(Of TBL_ACTIVITY)
 		Get
 			Return Me._ACTIVITY_EDITUSERID_FK
@@ -453,7 +453,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_ACTIVITY_ORGANIZEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="ORGANIZEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="ACTIVITY_ORGANIZEUSERID_FK", Storage:="_ACTIVITY_ORGANIZEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="ORGANIZEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property ACTIVITY_ORGANIZEUSERID_FK() As EntitySet(Of TBL_ACTIVITY)
 		Get
 			Return Me._ACTIVITY_ORGANIZEUSERID_FK
@@ -493,7 +493,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_COMPANY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="COMPANY_EDITUSERID_FK", Storage:="_COMPANY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property COMPANY_EDITUSERID_FK() As EntitySet(Of TBL_COMPANY)
 		Get
 			Return Me._COMPANY_EDITUSERID_FK
@@ -503,7 +503,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_COMPANY_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="COMPANY_MANAGEUSERID_FK", Storage:="_COMPANY_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property COMPANY_MANAGEUSERID_FK() As EntitySet(Of TBL_COMPANY)
 		Get
 			Return Me._COMPANY_MANAGEUSERID_FK
@@ -533,7 +533,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_CONTACT_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="CONTACT_EDITUSERID_FK", Storage:="_CONTACT_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property CONTACT_EDITUSERID_FK() As EntitySet(Of TBL_CONTACT)
 		Get
 			Return Me._CONTACT_EDITUSERID_FK
@@ -543,7 +543,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_CONTACT_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="CONTACT_MANAGEUSERID_FK", Storage:="_CONTACT_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property CONTACT_MANAGEUSERID_FK() As EntitySet(Of TBL_CONTACT)
 		Get
 			Return Me._CONTACT_MANAGEUSERID_FK
@@ -573,7 +573,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_GROUP_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="GROUP_EDITUSERID_FK", Storage:="_GROUP_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property GROUP_EDITUSERID_FK() As EntitySet(Of TBL_GROUP)
 		Get
 			Return Me._GROUP_EDITUSERID_FK
@@ -583,7 +583,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_GROUP_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="GROUP_MANAGEUSERID_FK", Storage:="_GROUP_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property GROUP_MANAGEUSERID_FK() As EntitySet(Of TBL_GROUP)
 		Get
 			Return Me._GROUP_MANAGEUSERID_FK
@@ -603,7 +603,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_HISTORY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="HISTORY_EDITUSERID_FK", Storage:="_HISTORY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property HISTORY_EDITUSERID_FK() As EntitySet(Of TBL_HISTORY)
 		Get
 			Return Me._HISTORY_EDITUSERID_FK
@@ -613,7 +613,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_HISTORY_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="HISTORY_MANAGEUSERID_FK", Storage:="_HISTORY_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property HISTORY_MANAGEUSERID_FK() As EntitySet(Of TBL_HISTORY)
 		Get
 			Return Me._HISTORY_MANAGEUSERID_FK
@@ -633,7 +633,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_NOTE_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="NOTE_MANAGEUSERID_FK", Storage:="_NOTE_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property NOTE_MANAGEUSERID_FK() As EntitySet(Of TBL_NOTE)
 		Get
 			Return Me._NOTE_MANAGEUSERID_FK
@@ -663,7 +663,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_OPPORTUNITY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="OPPORTUNITY_EDITUSERID_FK", Storage:="_OPPORTUNITY_EDITUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="EDITUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property OPPORTUNITY_EDITUSERID_FK() As EntitySet(Of TBL_OPPORTUNITY)
 		Get
 			Return Me._OPPORTUNITY_EDITUSERID_FK
@@ -673,7 +673,7 @@ Public Class TBL_ACCESSOR
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_OPPORTUNITY_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="OPPORTUNITY_MANAGEUSERID_FK", Storage:="_OPPORTUNITY_MANAGEUSERID_FK", ThisKey:="ACCESSORID", OtherKey:="MANAGEUSERID", DeleteRule:="NO ACTION")>  _
 	Public Property OPPORTUNITY_MANAGEUSERID_FK() As EntitySet(Of TBL_OPPORTUNITY)
 		Get
 			Return Me._OPPORTUNITY_MANAGEUSERID_FK

@@ -214,7 +214,7 @@ Public Class TBL_SYSVALUE
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_GROUPQUERY_VALUEID2_FK", ThisKey:="VALUEID", OtherKey:="VALUEID2", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="GROUPQUERY_VALUEID2_FK", Storage:="_GROUPQUERY_VALUEID2_FK", ThisKey:="VALUEID", OtherKey:="VALUEID2", DeleteRule:="NO ACTION")>  _
 	Public Property GROUPQUERY_VALUEID2_FK() As EntitySet(Of TBL_GROUPQUERY)
 		Get
 			Return Me._GROUPQUERY_VALUEID2_FK
@@ -234,7 +234,7 @@ Public Class TBL_SYSVALUE
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Storage:="_SYNCSETQUERY_VALUEID2_FK", ThisKey:="VALUEID", OtherKey:="VALUEID2", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="SYNCSETQUERY_VALUEID2_FK", Storage:="_SYNCSETQUERY_VALUEID2_FK", ThisKey:="VALUEID", OtherKey:="VALUEID2", DeleteRule:="NO ACTION")>  _
 	Public Property SYNCSETQUERY_VALUEID2_FK() As EntitySet(Of TBL_SYNCSETQUERY)
 		Get
 			Return Me._SYNCSETQUERY_VALUEID2_FK
