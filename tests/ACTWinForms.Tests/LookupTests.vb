@@ -48,4 +48,19 @@ Public Class LookupTests
     End Using
   End Sub
 
+  ' A lookup call that fails still ends the framework session.
+  <Fact>
+  Public Sub FailingLookupStillLogsOff()
+    Using driver As New FormDriver()
+      driver.Click("rbLookup")
+      Try
+        TestDatabase.Execute("UPDATE TBL_SYSCOLUMN SET COLUMNNAME = 'BUSINESS_STATE_' WHERE COLUMNNAME = 'BUSINESS_STATE'")
+        Assert.Throws(Of ArgumentException)(Sub() driver.Click("btnPerformSelectedAction"))
+      Finally
+        TestDatabase.Execute("UPDATE TBL_SYSCOLUMN SET COLUMNNAME = 'BUSINESS_STATE' WHERE COLUMNNAME = 'BUSINESS_STATE_'")
+      End Try
+      Assert.Throws(Of InvalidOperationException)(Sub() driver.Framework.Contacts.GetFieldDescriptor("TBL_CONTACT.LASTNAME", True))
+    End Using
+  End Sub
+
 End Class

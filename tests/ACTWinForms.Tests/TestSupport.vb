@@ -111,6 +111,13 @@ Public Class FormDriver
     End Get
   End Property
 
+  ''' <summary>The framework that Form1 signs in with (its private field).</summary>
+  Public ReadOnly Property Framework As Act.Framework.ActFramework
+    Get
+      Return DirectCast(GetType(Form1).GetField("framework", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), Act.Framework.ActFramework)
+    End Get
+  End Property
+
   Public ReadOnly Property Explanation As String
     Get
       Return Find("lblExplanation").Text
