@@ -20,7 +20,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (Me._CONTACTID1.Equals(Value) = false) Then
 				Me._CONTACTID1 = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (Me._CONTACTID2.Equals(Value) = false) Then
 				Me._CONTACTID2 = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -52,7 +50,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (String.Equals(Me._CONTACT1_ROLE, Value) = false) Then
 				Me._CONTACT1_ROLE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -70,7 +67,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (String.Equals(Me._CONTACT2_ROLE, Value) = false) Then
 				Me._CONTACT2_ROLE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -84,7 +80,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (Me._CREATE_DATE.Equals(Value) = false) Then
 				Me._CREATE_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -102,7 +97,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (Me._CREATEUSERID.Equals(Value) = false) Then
 				Me._CREATEUSERID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -120,7 +114,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (String.Equals(Me._DETAILS, Value) = false) Then
 				Me._DETAILS = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -137,7 +130,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (Me._EDIT_DATE.Equals(Value) = false) Then
 				Me._EDIT_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -151,7 +143,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (Me._EDITUSERID.Equals(Value) = false) Then
 				Me._EDITUSERID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -165,7 +156,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (String.Equals(Me._LAST_EDITED_BY, Value) = false) Then
 				Me._LAST_EDITED_BY = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -179,7 +169,6 @@ Public Class FNR_CONTACT_CONTACTResult
 			If (String.Equals(Me._RECORD_CREATOR, Value) = false) Then
 				Me._RECORD_CREATOR = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -20,7 +20,6 @@ Public Class FNR_CONTACT_HISTORYResult
 			If (Me._CONTACTID.Equals(Value) = false) Then
 				Me._CONTACTID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_CONTACT_HISTORYResult
 			If (Me._HISTORYID.Equals(Value) = false) Then
 				Me._HISTORYID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -20,7 +20,6 @@ Public Class FNR_CONTACT_OPPORTUNITYResult
 			If (Me._CONTACTID.Equals(Value) = false) Then
 				Me._CONTACTID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_CONTACT_OPPORTUNITYResult
 			If (Me._OPPORTUNITYID.Equals(Value) = false) Then
 				Me._OPPORTUNITYID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

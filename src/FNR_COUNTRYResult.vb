@@ -19,7 +19,6 @@ Public Class FNR_COUNTRYResult
 			If (Me._COUNTRYID.Equals(Value) = false) Then
 				Me._COUNTRYID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -19,7 +19,6 @@ Public Class FNR_DBCONFIGResult
 			If (Me._DBCONFIGID.Equals(Value) = false) Then
 				Me._DBCONFIGID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -37,7 +36,6 @@ Public Class FNR_DBCONFIGResult
 			If (Me._CREATE_DATE.Equals(Value) = false) Then
 				Me._CREATE_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -51,7 +49,6 @@ Public Class FNR_DBCONFIGResult
 			If (Me._EDIT_DATE.Equals(Value) = false) Then
 				Me._EDIT_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -19,7 +19,6 @@ Public Class FNR_EMAILResult
 			If (Me._EMAILID.Equals(Value) = false) Then
 				Me._EMAILID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -37,7 +36,6 @@ Public Class FNR_EMAILResult
 			If (String.Equals(Me._E_MAIL, Value) = false) Then
 				Me._E_MAIL = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -20,7 +20,6 @@ Public Class FNR_EVENTLOGDETAILResult
 			If (String.Equals(Me._DETAILS, Value) = false) Then
 				Me._DETAILS = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

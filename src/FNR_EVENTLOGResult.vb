@@ -19,7 +19,6 @@ Public Class FNR_EVENTLOGResult
 			If (Me._EVENTLOGID.Equals(Value) = false) Then
 				Me._EVENTLOGID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -22,7 +22,6 @@ Public Class FNR_EVENTLOGTYPEResult
 			If (Me._EVENTLOGTYPEID.Equals(Value) = false) Then
 				Me._EVENTLOGTYPEID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

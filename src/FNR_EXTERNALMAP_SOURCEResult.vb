@@ -20,7 +20,6 @@ Public Class FNR_EXTERNALMAP_SOURCEResult
 			If (Me._SOURCEID.Equals(Value) = false) Then
 				Me._SOURCEID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_EXTERNALMAP_SOURCEResult
 			If (Me._CREATE_DATE.Equals(Value) = false) Then
 				Me._CREATE_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -52,7 +50,6 @@ Public Class FNR_EXTERNALMAP_SOURCEResult
 			If (Me._CREATEUSERID.Equals(Value) = false) Then
 				Me._CREATEUSERID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

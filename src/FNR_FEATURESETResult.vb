@@ -20,7 +20,6 @@ Public Class FNR_FEATURESETResult
 			If (Me._FEATURESETID.Equals(Value) = false) Then
 				Me._FEATURESETID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_FEATURESETResult
 			If (Me._CREATE_DATE.Equals(Value) = false) Then
 				Me._CREATE_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -52,7 +50,6 @@ Public Class FNR_FEATURESETResult
 			If (Me._CREATEUSERID.Equals(Value) = false) Then
 				Me._CREATEUSERID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -70,7 +67,6 @@ Public Class FNR_FEATURESETResult
 			If (Me._EDIT_DATE.Equals(Value) = false) Then
 				Me._EDIT_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -84,7 +80,6 @@ Public Class FNR_FEATURESETResult
 			If (Me._EDITUSERID.Equals(Value) = false) Then
 				Me._EDITUSERID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

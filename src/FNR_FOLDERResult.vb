@@ -19,7 +19,6 @@ Public Class FNR_FOLDERResult
 			If (Me._FOLDERID.Equals(Value) = false) Then
 				Me._FOLDERID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -19,7 +19,6 @@ Public Class FNR_GROUPQUERYResult
 			If (Me._GROUPQUERYID.Equals(Value) = false) Then
 				Me._GROUPQUERYID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

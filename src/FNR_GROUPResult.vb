@@ -33,7 +33,6 @@ Public Class FNR_GROUPResult
 			If (Me._GROUPID.Equals(Value) = false) Then
 				Me._GROUPID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -53,7 +52,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._ADDRESS_1, Value) = false) Then
 				Me._ADDRESS_1 = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -67,7 +65,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._ADDRESS_2, Value) = false) Then
 				Me._ADDRESS_2 = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -81,7 +78,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._ADDRESS_3, Value) = false) Then
 				Me._ADDRESS_3 = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -95,7 +91,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._CITY, Value) = false) Then
 				Me._CITY = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -109,7 +104,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._COUNTRY, Value) = false) Then
 				Me._COUNTRY = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -127,7 +121,6 @@ Public Class FNR_GROUPResult
 			If (Me._CREATE_DATE.Equals(Value) = false) Then
 				Me._CREATE_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -141,7 +134,6 @@ Public Class FNR_GROUPResult
 			If (Me._EDIT_DATE.Equals(Value) = false) Then
 				Me._EDIT_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -159,7 +151,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._GROUP_DESCRIPTION, Value) = false) Then
 				Me._GROUP_DESCRIPTION = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -173,7 +164,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._GROUP_NAME, Value) = false) Then
 				Me._GROUP_NAME = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -191,7 +181,6 @@ Public Class FNR_GROUPResult
 			If (Me._HAS_SUBGROUPS.Equals(Value) = false) Then
 				Me._HAS_SUBGROUPS = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -208,7 +197,6 @@ Public Class FNR_GROUPResult
 			If (Me._HIERARCHY_LEVEL.Equals(Value) = false) Then
 				Me._HIERARCHY_LEVEL = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -222,7 +210,6 @@ Public Class FNR_GROUPResult
 			If (Me._IMPORT_DATE.Equals(Value) = false) Then
 				Me._IMPORT_DATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -236,7 +223,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._LAST_EDITED_BY, Value) = false) Then
 				Me._LAST_EDITED_BY = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -254,7 +240,6 @@ Public Class FNR_GROUPResult
 			If (Me._PARENTGROUPID.Equals(Value) = false) Then
 				Me._PARENTGROUPID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -268,7 +253,6 @@ Public Class FNR_GROUPResult
 			If (Me._IS_PRIVATE.Equals(Value) = false) Then
 				Me._IS_PRIVATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -282,7 +266,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._RECORD_CREATOR, Value) = false) Then
 				Me._RECORD_CREATOR = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -296,7 +279,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._RECORD_MANAGER, Value) = false) Then
 				Me._RECORD_MANAGER = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -310,7 +292,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._STATE, Value) = false) Then
 				Me._STATE = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -324,7 +305,6 @@ Public Class FNR_GROUPResult
 			If (String.Equals(Me._ZIP_CODE, Value) = false) Then
 				Me._ZIP_CODE = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

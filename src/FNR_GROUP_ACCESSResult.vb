@@ -20,7 +20,6 @@ Public Class FNR_GROUP_ACCESSResult
 			If (String.Equals(Me._ACCESS_LEVEL, Value) = false) Then
 				Me._ACCESS_LEVEL = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_GROUP_ACCESSResult
 			If (Me._GROUP_ACCESS_GROUPID.Equals(Value) = false) Then
 				Me._GROUP_ACCESS_GROUPID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -20,7 +20,6 @@ Public Class FNR_GROUP_ACLResult
 			If (Me._GROUPID.Equals(Value) = false) Then
 				Me._GROUPID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_GROUP_ACLResult
 			If (Me._ACCESSORID.Equals(Value) = false) Then
 				Me._ACCESSORID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

@@ -20,7 +20,6 @@ Public Class FNR_GROUP_ACTIVITYResult
 			If (Me._GROUPID.Equals(Value) = false) Then
 				Me._GROUPID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_GROUP_ACTIVITYResult
 			If (Me._ACTIVITYID.Equals(Value) = false) Then
 				Me._ACTIVITYID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class

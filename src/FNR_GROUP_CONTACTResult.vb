@@ -20,7 +20,6 @@ Public Class FNR_GROUP_CONTACTResult
 			If (Me._GROUPID.Equals(Value) = false) Then
 				Me._GROUPID = Value
 			End If
-			Return
 		End Set
 	End Property
 
@@ -34,7 +33,6 @@ Public Class FNR_GROUP_CONTACTResult
 			If (Me._CONTACTID.Equals(Value) = false) Then
 				Me._CONTACTID = Value
 			End If
-			Return
 		End Set
 	End Property
 End Class
