@@ -70,16 +70,16 @@ Public Class TBL_CONTACT_NOTE
             Return Me._TBL_CONTACT.Entity
         End Get
         Set(ByVal value As TBL_CONTACT)
-            Dim _previousValue As TBL_CONTACT = Me._TBL_CONTACT.Entity
+            Dim previousValue As TBL_CONTACT = Me._TBL_CONTACT.Entity
             ' If the reference has never been loaded or assigned, the body runs even for an
             ' equal value, so the reference becomes marked as assigned.
-            If ((Object.Equals(_previousValue, value) = False) OrElse (Me._TBL_CONTACT.HasLoadedOrAssignedValue = False)) Then
+            If ((Object.Equals(previousValue, value) = False) OrElse (Me._TBL_CONTACT.HasLoadedOrAssignedValue = False)) Then
                 Me.SendPropertyChanging()
-                If (Not (_previousValue) Is Nothing) Then
+                If (Not (previousValue) Is Nothing) Then
                     ' The old link is dropped here before the row is removed from that
                     ' contact's TBL_CONTACT_NOTE list, and the new one is set only afterwards.
                     Me._TBL_CONTACT.Entity = Nothing
-                    _previousValue.TBL_CONTACT_NOTE.Remove(Me)
+                    previousValue.TBL_CONTACT_NOTE.Remove(Me)
                 End If
                 Me._TBL_CONTACT.Entity = value
                 If (Not (value) Is Nothing) Then
@@ -103,14 +103,14 @@ Public Class TBL_CONTACT_NOTE
             Return Me._TBL_NOTE.Entity
         End Get
         Set(ByVal value As TBL_NOTE)
-            Dim _previousValue As TBL_NOTE = Me._TBL_NOTE.Entity
+            Dim previousValue As TBL_NOTE = Me._TBL_NOTE.Entity
             ' The same rules apply as for TBL_CONTACT: an equal value is skipped only after
             ' the reference has been loaded or assigned.
-            If ((Object.Equals(_previousValue, value) = False) OrElse (Me._TBL_NOTE.HasLoadedOrAssignedValue = False)) Then
+            If ((Object.Equals(previousValue, value) = False) OrElse (Me._TBL_NOTE.HasLoadedOrAssignedValue = False)) Then
                 Me.SendPropertyChanging()
-                If (Not (_previousValue) Is Nothing) Then
+                If (Not (previousValue) Is Nothing) Then
                     Me._TBL_NOTE.Entity = Nothing
-                    _previousValue.TBL_CONTACT_NOTE.Remove(Me)
+                    previousValue.TBL_CONTACT_NOTE.Remove(Me)
                 End If
                 Me._TBL_NOTE.Entity = value
                 If (Not (value) Is Nothing) Then

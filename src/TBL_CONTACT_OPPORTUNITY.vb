@@ -73,17 +73,17 @@ Public Class TBL_CONTACT_OPPORTUNITY
             Return Me._TBL_CONTACT.Entity
         End Get
         Set(ByVal value As TBL_CONTACT)
-            Dim _previousValue As TBL_CONTACT = Me._TBL_CONTACT.Entity
+            Dim previousValue As TBL_CONTACT = Me._TBL_CONTACT.Entity
             ' An equal value is ignored only once the reference has been loaded or assigned,
             ' so even assigning Nothing first counts as an assignment.
-            If ((Object.Equals(_previousValue, value) = False) OrElse (Me._TBL_CONTACT.HasLoadedOrAssignedValue = False)) Then
+            If ((Object.Equals(previousValue, value) = False) OrElse (Me._TBL_CONTACT.HasLoadedOrAssignedValue = False)) Then
                 Me.SendPropertyChanging()
-                If (Not (_previousValue) Is Nothing) Then
+                If (Not (previousValue) Is Nothing) Then
                     ' The row stops pointing at the old contact before it leaves that
                     ' contact's TBL_CONTACT_OPPORTUNITY list, and it joins the new list only
                     ' after the reference is set.
                     Me._TBL_CONTACT.Entity = Nothing
-                    _previousValue.TBL_CONTACT_OPPORTUNITY.Remove(Me)
+                    previousValue.TBL_CONTACT_OPPORTUNITY.Remove(Me)
                 End If
                 Me._TBL_CONTACT.Entity = value
                 If (Not (value) Is Nothing) Then
@@ -107,14 +107,14 @@ Public Class TBL_CONTACT_OPPORTUNITY
             Return Me._TBL_OPPORTUNITY.Entity
         End Get
         Set(ByVal value As TBL_OPPORTUNITY)
-            Dim _previousValue As TBL_OPPORTUNITY = Me._TBL_OPPORTUNITY.Entity
-            If ((Object.Equals(_previousValue, value) = False) OrElse (Me._TBL_OPPORTUNITY.HasLoadedOrAssignedValue = False)) Then
+            Dim previousValue As TBL_OPPORTUNITY = Me._TBL_OPPORTUNITY.Entity
+            If ((Object.Equals(previousValue, value) = False) OrElse (Me._TBL_OPPORTUNITY.HasLoadedOrAssignedValue = False)) Then
                 Me.SendPropertyChanging()
                 ' As with the contact side, the old opportunity is unlinked on this side first
                 ' and then removed from its collection.
-                If (Not (_previousValue) Is Nothing) Then
+                If (Not (previousValue) Is Nothing) Then
                     Me._TBL_OPPORTUNITY.Entity = Nothing
-                    _previousValue.TBL_CONTACT_OPPORTUNITY.Remove(Me)
+                    previousValue.TBL_CONTACT_OPPORTUNITY.Remove(Me)
                 End If
                 Me._TBL_OPPORTUNITY.Entity = value
                 If (Not (value) Is Nothing) Then
