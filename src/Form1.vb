@@ -96,21 +96,21 @@ Public Class Form1
           Dim lastNameField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.LASTNAME", True)
           Dim firstNameField = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.FIRSTNAME", True)
           Dim userField10 = framework.Contacts.GetFieldDescriptor("TBL_CONTACT.USER10", True)
-          Dim unsortedContacts = aContactSource.GetContacts(New Act.Shared.Collections.SortCriteria() {New Act.Shared.Collections.SortCriteria(lastNameField, System.ComponentModel.ListSortDirection.Ascending),
-                                                                                                          New Act.Shared.Collections.SortCriteria(firstNameField, System.ComponentModel.ListSortDirection.Ascending)})
+          Dim sortedContacts = aContactSource.GetContacts(New Act.Shared.Collections.SortCriteria() {New Act.Shared.Collections.SortCriteria(lastNameField, System.ComponentModel.ListSortDirection.Ascending),
+                                                                                                        New Act.Shared.Collections.SortCriteria(firstNameField, System.ComponentModel.ListSortDirection.Ascending)})
           Dim dataSource As List(Of ContactIdentity) = New List(Of ContactIdentity)
-          Dim item2 As ContactIdentity
+          Dim anItem As ContactIdentity
           ' Rows keep the order from the sort criteria: last name first, then first name.
-          For index = 0 To unsortedContacts.Count - 1
-            item2 = New ContactIdentity With {.CompanyName = unsortedContacts(index).Company, .LastName = unsortedContacts(index).LastName, .FirstName = unsortedContacts(index).FirstName, .City = CType(unsortedContacts(index).Fields("CITY", Act.Framework.MutableEntities.FieldNameType.Logical), String), .State = CType(unsortedContacts(index).Fields("STATE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .Phone = CType(unsortedContacts(index).Fields("PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .MobilePhone = CType(unsortedContacts(index).Fields("MOBILE_PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String)}
-            dataSource.Add(item2)
+          For index = 0 To sortedContacts.Count - 1
+            anItem = New ContactIdentity With {.CompanyName = sortedContacts(index).Company, .LastName = sortedContacts(index).LastName, .FirstName = sortedContacts(index).FirstName, .City = CType(sortedContacts(index).Fields("CITY", Act.Framework.MutableEntities.FieldNameType.Logical), String), .State = CType(sortedContacts(index).Fields("STATE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .Phone = CType(sortedContacts(index).Fields("PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String), .MobilePhone = CType(sortedContacts(index).Fields("MOBILE_PHONE", Act.Framework.MutableEntities.FieldNameType.Logical), String)}
+            dataSource.Add(anItem)
             ' Both tests must hold, so a second run finds USER10 already filled and writes nothing.
             ' Contacts managed by another user are shown but left unchanged. Update is called only
             ' after a value has been set.
-            If unsortedContacts(index).Fields("USER10", Act.Framework.MutableEntities.FieldNameType.Logical) = String.Empty AndAlso unsortedContacts(index).IsRequestingUserRecordManager Then
+            If sortedContacts(index).Fields("USER10", Act.Framework.MutableEntities.FieldNameType.Logical) = String.Empty AndAlso sortedContacts(index).IsRequestingUserRecordManager Then
               ' Now.ToString formats the time in the current culture.
-              userField10.SetValue(unsortedContacts(index), Now.ToString)
-              unsortedContacts(index).Update()
+              userField10.SetValue(sortedContacts(index), Now.ToString)
+              sortedContacts(index).Update()
             End If
           Next
           DataGridView1.DataSource = dataSource
