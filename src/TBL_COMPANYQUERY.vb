@@ -426,7 +426,7 @@ Public Class TBL_COMPANYQUERY
     End Property
     
     ''' <summary>
-    ''' This is paired with VALUEID2 and with the value object's VALUE set. Keep the two pairs
+    ''' This is paired with VALUEID2 and with the value object's COMPANYQUERY_VALUEID2_FK set. Keep the two pairs
     ''' apart, or the row lands in the wrong collection.
     ''' </summary>
     <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="COMPANYQUERY_VALUEID2_FK", Storage:="_VALUEID2TBL_SYSVALUE", ThisKey:="VALUEID2", OtherKey:="VALUEID", IsForeignKey:=true)>  _
@@ -442,12 +442,12 @@ Public Class TBL_COMPANYQUERY
                 If ((previousValue Is Nothing)  _
                             = false) Then
                     Me._VALUEID2TBL_SYSVALUE.Entity = Nothing
-                    previousValue.VALUE.Remove(Me)
+                    previousValue.COMPANYQUERY_VALUEID2_FK.Remove(Me)
                 End If
                 Me._VALUEID2TBL_SYSVALUE.Entity = value
                 If ((value Is Nothing)  _
                             = false) Then
-                    value.VALUE.Add(Me)
+                    value.COMPANYQUERY_VALUEID2_FK.Add(Me)
                     Me._VALUEID2 = value.VALUEID
                 Else
                     Me._VALUEID2 = CType(Nothing,Global.System.Nullable(Of Byte))

@@ -67,15 +67,15 @@ Public Class TBL_SYSCALCCOLUMN
                 If ((previousValue Is Nothing)  _
                             = false) Then
                     Me._CALCCOLUMN.Entity = Nothing
-                    ' The calculated-column reference is mirrored in the parent's COLUMN list, not
+                    ' The calculated-column reference is mirrored in the parent's SYSCALCCOLUMN_CALCCOLUMNID_FK list, not
                     ' in TBL_SYSCALCCOLUMN.
-                    previousValue.COLUMN.Remove(Me)
+                    previousValue.SYSCALCCOLUMN_CALCCOLUMNID_FK.Remove(Me)
                 End If
 
                 Me._CALCCOLUMN.Entity = value
                 If ((value Is Nothing)  _
                             = false) Then
-                    value.COLUMN.Add(Me)
+                    value.SYSCALCCOLUMN_CALCCOLUMNID_FK.Add(Me)
                     Me._CALCCOLUMNID = value.COLUMNID
                 Else
                     Me._CALCCOLUMNID = CType(Nothing, System.Guid)

@@ -124,7 +124,7 @@ Public Class TBL_SYSCOLUMN
     
     Private _TBL_SYSCALCCOLUMN As EntitySet(Of TBL_SYSCALCCOLUMN)
     
-    Private _COLUMN As EntitySet(Of TBL_SYSCALCCOLUMN)
+    Private _SYSCALCCOLUMN_CALCCOLUMNID_FK As EntitySet(Of TBL_SYSCALCCOLUMN)
     
     Private _TBL_SYSDATATYPE As EntityRef(Of TBL_SYSDATATYPE)
     
@@ -156,7 +156,7 @@ Public Class TBL_SYSCOLUMN
         Me._TBL_PICKLIST_SYSCOLUMN = New EntitySet(Of TBL_PICKLIST_SYSCOLUMN)(AddressOf Me.attach_TBL_PICKLIST_SYSCOLUMN, AddressOf Me.detach_TBL_PICKLIST_SYSCOLUMN)
         Me._TBL_SYNCSETQUERY = New EntitySet(Of TBL_SYNCSETQUERY)(AddressOf Me.attach_TBL_SYNCSETQUERY, AddressOf Me.detach_TBL_SYNCSETQUERY)
         Me._TBL_SYSCALCCOLUMN = New EntitySet(Of TBL_SYSCALCCOLUMN)(AddressOf Me.attach_TBL_SYSCALCCOLUMN, AddressOf Me.detach_TBL_SYSCALCCOLUMN)
-        Me._COLUMN = New EntitySet(Of TBL_SYSCALCCOLUMN)(AddressOf Me.attach_COLUMN, AddressOf Me.detach_COLUMN)
+        Me._SYSCALCCOLUMN_CALCCOLUMNID_FK = New EntitySet(Of TBL_SYSCALCCOLUMN)(AddressOf Me.attach_SYSCALCCOLUMN_CALCCOLUMNID_FK, AddressOf Me.detach_SYSCALCCOLUMN_CALCCOLUMNID_FK)
         ' The default EntityRef has no entity and no deferred source. HasLoadedOrAssignedValue
         ' stays False until LINQ to SQL loads it or an association setter below assigns it.
         Me._TBL_SYSDATATYPE = CType(Nothing,EntityRef(Of TBL_SYSDATATYPE))
@@ -957,7 +957,7 @@ Public Class TBL_SYSCOLUMN
     End Property
     
     ''' <summary>
-    ''' Holds rows where this column is BASECOLUMNID. The COLUMN set holds rows where it is
+    ''' Holds rows where this column is BASECOLUMNID. The SYSCALCCOLUMN_CALCCOLUMNID_FK set holds rows where it is
     ''' CALCCOLUMNID, so one TBL_SYSCALCCOLUMN row can appear in the sets of two different columns.
     ''' </summary>
     <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="SYSCALCCOLUMN_BASECOLUMNID_FK", Storage:="_TBL_SYSCALCCOLUMN", ThisKey:="COLUMNID", OtherKey:="BASECOLUMNID", DeleteRule:="NO ACTION")>  _
@@ -970,13 +970,13 @@ Public Class TBL_SYSCOLUMN
         End Set
     End Property
     
-    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="SYSCALCCOLUMN_CALCCOLUMNID_FK", Storage:="_COLUMN", ThisKey:="COLUMNID", OtherKey:="CALCCOLUMNID", DeleteRule:="NO ACTION")>  _
-    Public Property COLUMN() As EntitySet(Of TBL_SYSCALCCOLUMN)
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="SYSCALCCOLUMN_CALCCOLUMNID_FK", Storage:="_SYSCALCCOLUMN_CALCCOLUMNID_FK", ThisKey:="COLUMNID", OtherKey:="CALCCOLUMNID", DeleteRule:="NO ACTION")>  _
+    Public Property SYSCALCCOLUMN_CALCCOLUMNID_FK() As EntitySet(Of TBL_SYSCALCCOLUMN)
         Get
-            Return Me._COLUMN
+            Return Me._SYSCALCCOLUMN_CALCCOLUMNID_FK
         End Get
         Set
-            Me._COLUMN.Assign(value)
+            Me._SYSCALCCOLUMN_CALCCOLUMNID_FK.Assign(value)
         End Set
     End Property
     
@@ -1248,15 +1248,15 @@ Public Class TBL_SYSCOLUMN
     End Sub
     
     ''' <summary>
-    ''' This callback sets CALCCOLUMN rather than TBL_SYSCOLUMN, because the COLUMN set is keyed on
+    ''' This callback sets CALCCOLUMN rather than TBL_SYSCOLUMN, because the SYSCALCCOLUMN_CALCCOLUMNID_FK set is keyed on
     ''' CALCCOLUMNID.
     ''' </summary>
-    Private Sub attach_COLUMN(ByVal entity As TBL_SYSCALCCOLUMN)
+    Private Sub attach_SYSCALCCOLUMN_CALCCOLUMNID_FK(ByVal entity As TBL_SYSCALCCOLUMN)
         Me.SendPropertyChanging
         entity.CALCCOLUMN = Me
     End Sub
     
-    Private Sub detach_COLUMN(ByVal entity As TBL_SYSCALCCOLUMN)
+    Private Sub detach_SYSCALCCOLUMN_CALCCOLUMNID_FK(ByVal entity As TBL_SYSCALCCOLUMN)
         Me.SendPropertyChanging
         entity.CALCCOLUMN = Nothing
     End Sub

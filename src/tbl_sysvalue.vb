@@ -24,7 +24,7 @@ Public Class TBL_SYSVALUE
 	
 	Private _TBL_COMPANYQUERY As EntitySet(Of TBL_COMPANYQUERY)
 	
-	Private _VALUE As EntitySet(Of TBL_COMPANYQUERY)
+	Private _COMPANYQUERY_VALUEID2_FK As EntitySet(Of TBL_COMPANYQUERY)
 	
 	Private _TBL_GROUPQUERY As EntitySet(Of TBL_GROUPQUERY)
 	
@@ -71,7 +71,7 @@ Public Class TBL_SYSVALUE
         ' collection also sets or clears that query's back reference. All sets are built before
         ' OnCreated, so the hook never sees a Nothing collection.
         _TBL_COMPANYQUERY = New EntitySet(Of TBL_COMPANYQUERY)(New Action(Of TBL_COMPANYQUERY)(AddressOf Me.attach_TBL_COMPANYQUERY), New Action(Of TBL_COMPANYQUERY)(AddressOf Me.detach_TBL_COMPANYQUERY))
-        _VALUE = New EntitySet(Of TBL_COMPANYQUERY)(New Action(Of TBL_COMPANYQUERY)(AddressOf Me.attach_VALUE), New Action(Of TBL_COMPANYQUERY)(AddressOf Me.detach_VALUE))
+        _COMPANYQUERY_VALUEID2_FK = New EntitySet(Of TBL_COMPANYQUERY)(New Action(Of TBL_COMPANYQUERY)(AddressOf Me.attach_COMPANYQUERY_VALUEID2_FK), New Action(Of TBL_COMPANYQUERY)(AddressOf Me.detach_COMPANYQUERY_VALUEID2_FK))
         _TBL_GROUPQUERY = New EntitySet(Of TBL_GROUPQUERY)(New Action(Of TBL_GROUPQUERY)(AddressOf Me.attach_TBL_GROUPQUERY), New Action(Of TBL_GROUPQUERY)(AddressOf Me.detach_TBL_GROUPQUERY))
         _GROUPQUERY_VALUEID2_FK = New EntitySet(Of TBL_GROUPQUERY)(New Action(Of TBL_GROUPQUERY)(AddressOf Me.attach_GROUPQUERY_VALUEID2_FK), New Action(Of TBL_GROUPQUERY)(AddressOf Me.detach_GROUPQUERY_VALUEID2_FK))
         _TBL_SYNCSETQUERY = New EntitySet(Of TBL_SYNCSETQUERY)(New Action(Of TBL_SYNCSETQUERY)(AddressOf Me.attach_TBL_SYNCSETQUERY), New Action(Of TBL_SYNCSETQUERY)(AddressOf Me.detach_TBL_SYNCSETQUERY))
@@ -194,13 +194,13 @@ Public Class TBL_SYSVALUE
 	''' Holds query rows whose VALUEID2 points here, while TBL_COMPANYQUERY holds rows whose
 	''' VALUEID1 points here.
 	''' </summary>
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="COMPANYQUERY_VALUEID2_FK", Storage:="_VALUE", ThisKey:="VALUEID", OtherKey:="VALUEID2", DeleteRule:="NO ACTION")>  _
-	Public Property VALUE() As EntitySet(Of TBL_COMPANYQUERY)
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="COMPANYQUERY_VALUEID2_FK", Storage:="_COMPANYQUERY_VALUEID2_FK", ThisKey:="VALUEID", OtherKey:="VALUEID2", DeleteRule:="NO ACTION")>  _
+	Public Property COMPANYQUERY_VALUEID2_FK() As EntitySet(Of TBL_COMPANYQUERY)
 		Get
-			Return Me._VALUE
+			Return Me._COMPANYQUERY_VALUEID2_FK
 		End Get
 		Set
-			Me._VALUE.Assign(value)
+			Me._COMPANYQUERY_VALUEID2_FK.Assign(value)
 		End Set
 	End Property
 	
@@ -302,12 +302,12 @@ Public Class TBL_SYSVALUE
 	''' Sets the VALUEID2 side of the query, unlike attach_TBL_COMPANYQUERY, which sets the VALUEID1
 	''' side.
 	''' </summary>
-	Private Sub attach_VALUE(ByVal entity As TBL_COMPANYQUERY)
+	Private Sub attach_COMPANYQUERY_VALUEID2_FK(ByVal entity As TBL_COMPANYQUERY)
         Me.SendPropertyChanging
         entity.VALUEID2TBL_SYSVALUE = Me
 	End Sub
 	
-	Private Sub detach_VALUE(ByVal entity As TBL_COMPANYQUERY)
+	Private Sub detach_COMPANYQUERY_VALUEID2_FK(ByVal entity As TBL_COMPANYQUERY)
         Me.SendPropertyChanging
         entity.VALUEID2TBL_SYSVALUE = Nothing
 	End Sub
