@@ -70,13 +70,13 @@ Public Class TBL_SYSVALUE
         ' Each set gets attach and detach callbacks, so adding a query to or removing one from a
         ' collection also sets or clears that query's back reference. All sets are built before
         ' OnCreated, so the hook never sees a Nothing collection.
-        _TBL_COMPANYQUERY = New EntitySet(Of TBL_COMPANYQUERY)(New Action(Of TBL_COMPANYQUERY)(AddressOf Me.attach_TBL_COMPANYQUERY), New Action(Of TBL_COMPANYQUERY)(AddressOf Me.detach_TBL_COMPANYQUERY))
-        _COMPANYQUERY_VALUEID2_FK = New EntitySet(Of TBL_COMPANYQUERY)(New Action(Of TBL_COMPANYQUERY)(AddressOf Me.attach_COMPANYQUERY_VALUEID2_FK), New Action(Of TBL_COMPANYQUERY)(AddressOf Me.detach_COMPANYQUERY_VALUEID2_FK))
-        _TBL_GROUPQUERY = New EntitySet(Of TBL_GROUPQUERY)(New Action(Of TBL_GROUPQUERY)(AddressOf Me.attach_TBL_GROUPQUERY), New Action(Of TBL_GROUPQUERY)(AddressOf Me.detach_TBL_GROUPQUERY))
-        _GROUPQUERY_VALUEID2_FK = New EntitySet(Of TBL_GROUPQUERY)(New Action(Of TBL_GROUPQUERY)(AddressOf Me.attach_GROUPQUERY_VALUEID2_FK), New Action(Of TBL_GROUPQUERY)(AddressOf Me.detach_GROUPQUERY_VALUEID2_FK))
-        _TBL_SYNCSETQUERY = New EntitySet(Of TBL_SYNCSETQUERY)(New Action(Of TBL_SYNCSETQUERY)(AddressOf Me.attach_TBL_SYNCSETQUERY), New Action(Of TBL_SYNCSETQUERY)(AddressOf Me.detach_TBL_SYNCSETQUERY))
-        _SYNCSETQUERY_VALUEID2_FK = New EntitySet(Of TBL_SYNCSETQUERY)(New Action(Of TBL_SYNCSETQUERY)(AddressOf Me.attach_SYNCSETQUERY_VALUEID2_FK), New Action(Of TBL_SYNCSETQUERY)(AddressOf Me.detach_SYNCSETQUERY_VALUEID2_FK))
-        _TBL_SYSVALUEUSAGE = New EntitySet(Of TBL_SYSVALUEUSAGE)(New Action(Of TBL_SYSVALUEUSAGE)(AddressOf Me.attach_TBL_SYSVALUEUSAGE), New Action(Of TBL_SYSVALUEUSAGE)(AddressOf Me.detach_TBL_SYSVALUEUSAGE))
+        _TBL_COMPANYQUERY = New EntitySet(Of TBL_COMPANYQUERY)(AddressOf Me.attach_TBL_COMPANYQUERY, AddressOf Me.detach_TBL_COMPANYQUERY)
+        _COMPANYQUERY_VALUEID2_FK = New EntitySet(Of TBL_COMPANYQUERY)(AddressOf Me.attach_COMPANYQUERY_VALUEID2_FK, AddressOf Me.detach_COMPANYQUERY_VALUEID2_FK)
+        _TBL_GROUPQUERY = New EntitySet(Of TBL_GROUPQUERY)(AddressOf Me.attach_TBL_GROUPQUERY, AddressOf Me.detach_TBL_GROUPQUERY)
+        _GROUPQUERY_VALUEID2_FK = New EntitySet(Of TBL_GROUPQUERY)(AddressOf Me.attach_GROUPQUERY_VALUEID2_FK, AddressOf Me.detach_GROUPQUERY_VALUEID2_FK)
+        _TBL_SYNCSETQUERY = New EntitySet(Of TBL_SYNCSETQUERY)(AddressOf Me.attach_TBL_SYNCSETQUERY, AddressOf Me.detach_TBL_SYNCSETQUERY)
+        _SYNCSETQUERY_VALUEID2_FK = New EntitySet(Of TBL_SYNCSETQUERY)(AddressOf Me.attach_SYNCSETQUERY_VALUEID2_FK, AddressOf Me.detach_SYNCSETQUERY_VALUEID2_FK)
+        _TBL_SYSVALUEUSAGE = New EntitySet(Of TBL_SYSVALUEUSAGE)(AddressOf Me.attach_TBL_SYSVALUEUSAGE, AddressOf Me.detach_TBL_SYSVALUEUSAGE)
         OnCreated
 	End Sub
 	
