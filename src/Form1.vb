@@ -35,7 +35,7 @@ Public Class Form1
     DataGridView1.DataSource = Nothing
     Select Case rbOption
       Case "rbShowDataReader"
-        lblExplanation.Text = "Displays the TBL_ATTACHMENT table from the ACT2012Demo database using the ACTDataReader SQL login with password ""password"". Assumes this has been created in the ACT7 database instance after the database was installed. The account that installed the ACT7 instance is automatically granted sysadmin (sa) rights."
+        lblExplanation.Text = "Displays the TBL_ATTACHMENT table from the ACT2012Demo database using the ACTDataReader SQL login. Assumes this has been created in the ACT7 database instance after the database was installed. The account that installed the ACT7 instance is automatically granted sysadmin (sa) rights."
       Case "rbContactList"
         lblExplanation.Text = "Displays the contact list available for view by Pat Sample in ACT2012Demo, the administrator of the database."
       Case "rbLookup"
@@ -69,7 +69,7 @@ Public Class Form1
         framework.LogOff()
         DataGridView1.DataSource = contactDataSource
       Case "rbShowDataReader"
-        Dim context As ACT2012Demo = New ACT2012Demo(GetConnectionString()) 'Assumes the ACTDataReader SQL login has been set up with the password "password"
+        Dim context As ACT2012Demo = New ACT2012Demo(GetConnectionString()) 'Assumes the ACTDataReader SQL login in App.config has been set up
         ' ToList runs the query at once, so the grid gets a fixed list rather than a live query.
         Dim attachments = (From item In context.TBL_ATTACHMENT
                            Order By
@@ -131,7 +131,7 @@ Public Class Form1
   End Sub
 
   Private Function GetConnectionString() As String
-    Return "Data Source=(local)\ACT7; Initial Catalog=ACT2012Demo; Persist Security Info=True;User ID=ACTDataReader; Password=password;" 'Assumes the ACTDataReader SQL login has been set up with the password "password"
+    Return System.Configuration.ConfigurationManager.ConnectionStrings("ACT2012Demo").ConnectionString 'The ACTDataReader SQL login and its password are set in App.config
   End Function
 
   Private Sub btnPerformSelectedAction_Click(sender As System.Object, e As System.EventArgs) Handles btnPerformSelectedAction.Click

@@ -1,5 +1,7 @@
 Imports System.Collections.Generic
 Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Text
 Imports Xunit
 
 ' "Data Reader via LINQ-to-SQL" through Form1, the database server's stand-in (stubs/SqlServer)
@@ -61,6 +63,19 @@ Public Class DataReaderTests
         TestDatabase.Execute("ALTER USER 'ACTDataReader'@'localhost' IDENTIFIED BY 'password', 'ACTDataReader'@'127.0.0.1' IDENTIFIED BY 'password';")
         SqlConnection.ClearAllPools()
       End Try
+    End Using
+  End Sub
+
+  ' The login's password is read from the program's configuration: neither the program file nor
+  ' the explanation holds it.
+  <Fact>
+  Public Sub ThePasswordIsNeitherInTheProgramNorInTheExplanation()
+    Dim latin1 = Encoding.GetEncoding(28591)
+    Dim program = latin1.GetString(File.ReadAllBytes(GetType(Form1).Assembly.Location))
+    Assert.DoesNotContain(latin1.GetString(Encoding.Unicode.GetBytes("Password=password")), program)
+    Using driver As New FormDriver()
+      driver.Click("rbShowDataReader")
+      Assert.DoesNotContain("password", driver.Explanation)
     End Using
   End Sub
 
